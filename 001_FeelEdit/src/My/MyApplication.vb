@@ -1,0 +1,24 @@
+Namespace My
+Partial Class MyApplication
+
+    Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+        ' Registered at startup so it is in place before any Ionic.Zip type is needed.
+        AddHandler AppDomain.CurrentDomain.AssemblyResolve, New ResolveEventHandler(AddressOf CurrentDomain_AssemblyResolve)
+    End Sub
+
+    ''' <summary>
+    ''' incorpora la dll Ionic.Zip.dll ed la carica
+    ''' </summary>
+    Private Function CurrentDomain_AssemblyResolve(ByVal sender As Object, ByVal e As System.ResolveEventArgs) As System.Reflection.Assembly
+        ' Every failed assembly resolution is answered with the embedded Ionic.Zip, whatever
+        ' e.Name asks for.
+        Dim ios As IO.Stream = _
+            Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream("FeelEdit.Ionic.Zip.dll")
+        Dim buffer(ios.Length) As Byte
+        ios.Read(buffer, 0, CInt(ios.Length))
+        Return Reflection.Assembly.Load(buffer)
+    End Function
+
+
+End Class
+End Namespace

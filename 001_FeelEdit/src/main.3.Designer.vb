@@ -1,0 +1,52 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents imp_music_volume As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents cmdDebug As System.Windows.Forms.Button
+    Friend WithEvents imp_use_mouse As System.Windows.Forms.CheckBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents imp_keyboard_scroll_rate As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents imp_mouse_scroll_rate As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents imp_mouse_sensitivity As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents imp_joypad_dead_zone As System.Windows.Forms.TextBox
+    Friend WithEvents imp_use_joypad As System.Windows.Forms.CheckBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents imp_action_key As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents imp_menu_key As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents imp_menu_cancel As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents imp_menu_ok As System.Windows.Forms.TextBox
+    Friend WithEvents imp_next_letter_game As System.Windows.Forms.TextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents imp_previous_letter_game As System.Windows.Forms.TextBox
+    Friend WithEvents imp_next_page As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents imp_previous_page As System.Windows.Forms.TextBox
+    Friend WithEvents imp_next_game As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents imp_previous_game As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents imp_next_gamelist As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents imp_next_emulator As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents imp_next_platform As System.Windows.Forms.TextBox
+    Friend WithEvents imp_select_gamelist As System.Windows.Forms.TextBox
+    Friend WithEvents imp_select_emulator As System.Windows.Forms.TextBox
+    Friend WithEvents imp_select_platform As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents imp_find_game As System.Windows.Forms.TextBox
+End Class
