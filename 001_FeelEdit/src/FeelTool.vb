@@ -22,15 +22,15 @@ Public Class FeelTool
 
             Dim riga As String = leggi_riga(txtINI, True)
 
-            ' Empty lines and lines without the key are skipped. Contains also matches the key
-            ' inside a longer key or a value.
-            While riga.Length = 0 OrElse Not riga.Contains(chiave)
+            ' Empty lines and lines whose own key (the first word, after a leading "#") is
+            ' another one are skipped, so a longer key or a value holding the key is left alone.
+            While riga.Length = 0 OrElse chiave_riga(riga) <> chiave
 
                 Dim posizione_precedente As Integer = posizione_leggiriga
                 riga = leggi_riga(txtINI)
                 ' leggi_riga leaves the cursor unchanged at the end of the text, so an unchanged
                 ' cursor means the last line was read.
-                If (posizione_leggiriga = posizione_precedente OrElse posizione_leggiriga > txtINI.Text.Length) AndAlso Not riga.Contains(chiave) Then
+                If (posizione_leggiriga = posizione_precedente OrElse posizione_leggiriga > txtINI.Text.Length) AndAlso chiave_riga(riga) <> chiave Then
                     Throw New KeyNotFoundException(chiave)
                 End If
 
@@ -72,6 +72,50 @@ Public Class FeelTool
             Return False
         End Try
     End Function
+
+    ''' <summary>
+    ''' The key of an INI line: its first word, after a leading "#" when the key is commented out.
+    ''' </summary>
+    Private Function chiave_riga(ByVal riga As String) As String
+        Return riga.TrimStart("#"c).Split(" "c)(0)
+    End Function
+
+    ''' <summary>
+    ''' Returns the value of chiave in txtINI: the text after the key up to a "#" comment. A missing
+    ''' or commented-out key reads as "".
+    ''' </summary>
+    Public Function leggi_valore(ByVal chiave As String, ByVal txtINI As TextBox) As String
+        For Each riga As String In txtINI.Text.Split(New String() {vbCrLf}, StringSplitOptions.None)
+            If Not riga.StartsWith("#") AndAlso chiave_riga(riga) = chiave Then
+                Return riga.Split("#"c)(0).Substring(chiave.Length).Trim()
+            End If
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Shows in each imp_ control of contenitore the value of its key in txtINI: a CheckBox is
+    ''' checked for "1", smartasd_mode selects the numbered choice, a drop-down list selects the
+    ''' item, any other control shows the text.
+    ''' </summary>
+    Public Sub leggi_controlli(ByVal contenitore As Control, ByVal txtINI As TextBox)
+        For Each controllo As Control In contenitore.Controls
+            If controllo.Name.StartsWith("imp_") Then
+                Dim chiave As String = controllo.Name.Remove(0, 4)
+                Dim valore As String = leggi_valore(chiave, txtINI)
+                If TypeOf controllo Is CheckBox Then
+                    CType(controllo, CheckBox).Checked = (valore = "1")
+                ElseIf chiave = "smartasd_mode" Then
+                    Dim lista As ComboBox = controllo
+                    lista.SelectedIndex = If(IsNumeric(valore) AndAlso CInt(valore) < lista.Items.Count, CInt(valore), -1)
+                ElseIf TypeOf controllo Is ComboBox AndAlso CType(controllo, ComboBox).DropDownStyle = ComboBoxStyle.DropDownList Then
+                    CType(controllo, ComboBox).SelectedItem = valore
+                Else
+                    controllo.Text = valore
+                End If
+            End If
+        Next
+    End Sub
 
     ''' <summary>
     ''' Shared read cursor. Only leggi_riga with nuovalettura resets it to 0.

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class main
     Inherits System.Windows.Forms.Form
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
@@ -1937,4 +1953,11 @@ Partial Class main
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents imp_show_search_key As System.Windows.Forms.CheckBox
+    Friend WithEvents imp_show_clock As System.Windows.Forms.CheckBox
+    Friend WithEvents imp_update_beta As System.Windows.Forms.CheckBox
+    Friend WithEvents imp_smartasd_mode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents imp_smartasd_debug_mode As System.Windows.Forms.CheckBox
+    Friend WithEvents imp_service_mode_available As System.Windows.Forms.CheckBox
 End Class
