@@ -52,8 +52,9 @@ Public Class frmLayoutEdit
         preview.Top = CInt((My.Computer.Screen.WorkingArea.Height - preview.Height) / 2)
         Me.Left = CInt((My.Computer.Screen.WorkingArea.Width - larghezza) / 2)
         preview.Left = Me.Left + Me.Width + 10
-        ' Image.FromFile throws if main.png is missing under percorso\layouts\layout.
-        preview.BackgroundImage = Image.FromFile(_percorso & "\layouts\" & _layout & "\main.png")
+        ' Image.FromFile throws if main.png is missing under percorso\layouts\layout. It takes the
+        ' platform's separator only, so the path is built with it.
+        preview.BackgroundImage = Image.FromFile(_percorso & IO.Path.DirectorySeparatorChar & "layouts" & IO.Path.DirectorySeparatorChar & _layout & IO.Path.DirectorySeparatorChar & "main.png")
 
     End Sub
 
@@ -64,6 +65,7 @@ Public Class frmLayoutEdit
 
         _percorso = percorso
         _layout = layout
+        imp_path.Text = layout
 
     End Sub
 
@@ -73,27 +75,36 @@ Public Class frmLayoutEdit
 
     ''' <summary>
     ''' Grows from the top edge. Top moves up as Height grows, so the bottom edge stays put: Top 100
-    ''' and Height 50 become 99 and 51, and the bottom stays at 150. These buttons always act on
-    ''' preview.item_RomList, not on selecteditem.
+    ''' and Height 50 become 99 and 51, and the bottom stays at 150. These buttons act on
+    ''' selecteditem, and do nothing while no item is selected; setting selecteditem again shows
+    ''' its new bounds.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_size_up_plus.Click
-        preview.item_RomList.Top -= 1
-        preview.item_RomList.Height += 1
+        If selecteditem Is Nothing Then Exit Sub
+        selecteditem.Top -= 1
+        selecteditem.Height += 1
+        selecteditem = selecteditem
     End Sub
 
     ''' <summary>
     ''' Shrinks from the top edge and keeps the bottom edge fixed, the reverse of the step above.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_size_up_minus.Click
-        preview.item_RomList.Top += 1
-        preview.item_RomList.Height -= 1
+        If selecteditem Is Nothing Then Exit Sub
+        selecteditem.Top += 1
+        selecteditem.Height -= 1
+        selecteditem = selecteditem
     End Sub
 
     Private Sub btn_size_right_plus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_size_right_plus.Click
-        preview.item_RomList.Width += 1
+        If selecteditem Is Nothing Then Exit Sub
+        selecteditem.Width += 1
+        selecteditem = selecteditem
     End Sub
 
     Private Sub btn_size_right_minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_size_right_minus.Click
-        preview.item_RomList.Width -= 1
+        If selecteditem Is Nothing Then Exit Sub
+        selecteditem.Width -= 1
+        selecteditem = selecteditem
     End Sub
 End Class

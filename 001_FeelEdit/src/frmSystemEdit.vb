@@ -17,6 +17,11 @@ Public Class frmSystemEdit
 
     ' Aggiungere le eventuali istruzioni di inizializzazione dopo la chiamata a InitializeComponent().
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        systemname = txtSystemName.Text
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' When shown with ShowDialog, closing without a set DialogResult returns Cancel.
         Me.Close()

@@ -171,6 +171,16 @@ Public Class ucFeelSetting
     End Sub
 
     ''' <summary>
+    ''' Puts the chosen folder into the music path, which writes music_path.
+    ''' </summary>
+    Private Sub Button19_Click(sender As System.Object, e As System.EventArgs) Handles Button19.Click
+        Dim cartella As New FolderBrowserDialog
+        If cartella.ShowDialog(Me) = DialogResult.OK Then
+            imp_music_path.Text = cartella.SelectedPath
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Stop does not close the file, and the next play reuses the same object.
     ''' </summary>
     Private Sub cmd_music_path_stop_Click(sender As System.Object, e As System.EventArgs) Handles cmd_music_path_stop.Click
@@ -262,14 +272,15 @@ Public Class ucFeelSetting
                 End If
                 con.cmdSaveEmulator.Enabled = True
                 feel_tool.emu_level_saverequest = True
-                feel_tool.emu_level_savefile = UCase(con._platform & ".INI")
+                ' The file name is the selected system in upper case, e.g. "mame" gives "MAME.INI".
+                feel_tool.emu_level_savefile = UCase(con.lstSystem.SelectedItem & ".ini")
 
         End Select
 
 
     End Sub
 
-    Private Sub imp_emulator_title_TextChanged(sender As System.Object, e As System.EventArgs) Handles imp_music_volume.TextChanged, imp_sound_fx_volume.TextChanged
+    Private Sub imp_emulator_title_TextChanged(sender As System.Object, e As System.EventArgs) Handles imp_music_volume.TextChanged, imp_sound_fx_volume.TextChanged, imp_music_path.TextChanged
 
         Select Case levelsetting
             Case LevelSettingType.Platform
@@ -278,12 +289,12 @@ Public Class ucFeelSetting
                     Exit Sub
                 End If
                 ' sender is Object, so Name and Text are resolved at run time. The keys come out
-                ' as "music_volume" and "sound_fx_volume".
+                ' as "music_volume", "sound_fx_volume" and "music_path".
                 feel_tool.cambia_valore(sender.Name.Remove(0, 4), sender.Text, con.txtPlatformINI)
                 con.cmdSave.Enabled = True
                 feel_tool.platform_level_saverequest = True
-                ' UCase covers the extension too, so "mame" gives "MAME.INI" here as well.
-                feel_tool.platform_level_savefile = UCase(con.lstSystem.SelectedItem & ".ini")
+                ' UCase covers the extension too, so "arcade" gives "ARCADE.INI" here as well.
+                feel_tool.platform_level_savefile = UCase(con._platform & ".INI")
             Case LevelSettingType.Emulator
                 Dim con As ucEmulator = CType(CType(CType(CType(Me.Parent, TabPage).Parent, TabControl).Parent, TabPage).Parent, TabControl).Parent
                 If Not con.system_config_loaded Then
