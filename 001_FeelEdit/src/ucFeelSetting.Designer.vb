@@ -383,7 +383,7 @@ Partial Class ucFeelSetting
         Me.Controls.Add(Me.cmd_sound_fx_menu_play)
         Me.Controls.Add(Me.cmd_sound_fx_list_play)
         Me.Name = "ucFeelSetting"
-        Me.Size = New System.Drawing.Size(514, 227)
+        Me.Size = New System.Drawing.Size(631, 227)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

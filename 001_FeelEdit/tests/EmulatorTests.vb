@@ -48,6 +48,15 @@ Public Class EmulatorTests
     End Sub
 
     <Test>
+    Public Sub ClearAllEmptiesThePlatformOverrides()
+        WhenShown(Of Form)(Sub(domanda) domanda.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick(), "MessageBoxForm")
+        arcade.ucPlatformSetting.cmdClearFeelMaster.PerformClick()
+        Assert.That(arcade.txtPlatformINI.Text, Does.Contain(IniLine("current_layout", "") & vbCrLf))
+        Assert.That(arcade.txtPlatformINI.Text, Does.Contain(IniLine("sound_fx_list", "") & vbCrLf))
+        Assert.That(arcade.txtPlatformINI.Text, Does.Contain(IniLine("music_volume", "") & vbCrLf))
+    End Sub
+
+    <Test>
     Public Sub SelectingASystemFillsItsFieldsAndAnEditIsSaved()
         Assert.That(arcade.lstSystem.Items, [Is].EqualTo({"mame"}))
         ScegliSistema("mame")

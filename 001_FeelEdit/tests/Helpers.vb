@@ -76,15 +76,15 @@ Module Helpers
     End Function
 
     ''' <summary>
-    ''' Calls risposta with the first visible form of type T once it is open, which runs inside that
-    ''' form's modal loop.
+    ''' Calls risposta with the first visible form of type T (of the class named classe, when given)
+    ''' once it is open, which runs inside that form's modal loop.
     ''' </summary>
-    Sub WhenShown(Of T As Form)(ByVal risposta As Action(Of T))
+    Sub WhenShown(Of T As Form)(ByVal risposta As Action(Of T), Optional ByVal classe As String = Nothing)
         Dim orologio As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler orologio.Tick,
             Sub()
                 For Each aperta As Form In Application.OpenForms
-                    If TypeOf aperta Is T AndAlso aperta.Visible Then
+                    If TypeOf aperta Is T AndAlso aperta.Visible AndAlso (classe Is Nothing OrElse aperta.GetType().Name = classe) Then
                         orologio.Stop()
                         orologio.Dispose()
                         risposta(CType(aperta, T))
