@@ -1,9 +1,7 @@
 <TestFixture>
 Public Class EmulatorTests
+    Inherits FeelFixture
 
-    Dim radice As String
-    Dim feel As String
-    Dim finestra As main
     Dim arcade As ucEmulator
 
     ''' <summary>
@@ -11,18 +9,9 @@ Public Class EmulatorTests
     ''' </summary>
     <SetUp>
     Public Sub Apri()
-        radice = CopyStubs()
-        feel = Path.Combine(radice, "stubs", "feel")
-        finestra = OpenMain(feel)
         finestra.tabMain.SelectedTab = finestra.TabPage6
         arcade = finestra.Tab_Platform.TabPages(0).Controls(0)
         Pump()
-    End Sub
-
-    <TearDown>
-    Public Sub Chiudi()
-        Discard(finestra)
-        RemoveStubs(radice)
     End Sub
 
     Function Percorso(ParamArray parti() As String) As String

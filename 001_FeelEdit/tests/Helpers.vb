@@ -109,3 +109,34 @@ Module Helpers
     End Function
 
 End Module
+
+''' <summary>
+''' For each test, a fresh copy of the stand-ins and a main window that has opened its Feel folder.
+''' </summary>
+Public MustInherit Class FeelFixture
+
+    Protected radice As String
+    Protected feel As String
+    Protected finestra As main
+
+    <SetUp>
+    Public Sub ApriFeel()
+        radice = CopyStubs()
+        feel = Path.Combine(radice, "stubs", "feel")
+        Prepara()
+        finestra = OpenMain(feel)
+    End Sub
+
+    ''' <summary>
+    ''' Runs before the window opens the folder.
+    ''' </summary>
+    Protected Overridable Sub Prepara()
+    End Sub
+
+    <TearDown>
+    Public Sub ChiudiFeel()
+        Discard(finestra)
+        RemoveStubs(radice)
+    End Sub
+
+End Class

@@ -2,16 +2,10 @@ Imports SharpDX.DirectInput
 
 <TestFixture>
 Public Class KeyPressTests
-
-    Dim radice As String
-    Dim feel As String
-    Dim finestra As main
+    Inherits FeelFixture
 
     <SetUp>
     Public Sub Apri()
-        radice = CopyStubs()
-        feel = Path.Combine(radice, "stubs", "feel")
-        finestra = OpenMain(feel)
         finestra.TabControl1.SelectedTab = finestra.TabPage5
         Pump()
     End Sub
@@ -19,8 +13,6 @@ Public Class KeyPressTests
     <TearDown>
     Public Sub Chiudi()
         DirectInput.DetachJoysticks()
-        Discard(finestra)
-        RemoveStubs(radice)
     End Sub
 
     ''' <summary>

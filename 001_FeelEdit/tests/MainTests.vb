@@ -1,22 +1,6 @@
 <TestFixture>
 Public Class MainTests
-
-    Dim radice As String
-    Dim feel As String
-    Dim finestra As main
-
-    <SetUp>
-    Public Sub Apri()
-        radice = CopyStubs()
-        feel = Path.Combine(radice, "stubs", "feel")
-        finestra = OpenMain(feel)
-    End Sub
-
-    <TearDown>
-    Public Sub Chiudi()
-        Discard(finestra)
-        RemoveStubs(radice)
-    End Sub
+    Inherits FeelFixture
 
     <Test>
     Public Sub OpeningAFolderShowsFeelIni()

@@ -7,19 +7,14 @@ Imports System.Threading
 ''' </summary>
 <TestFixture>
 Public Class SoundTests
+    Inherits FeelFixture
 
     Const LUNGO As Integer = 1764000
-    Dim radice As String
-    Dim feel As String
-    Dim finestra As main
     Dim cattura As String
     Dim letti As Long
     Dim aperto As Boolean
 
-    <SetUp>
-    Public Sub Apri()
-        radice = CopyStubs()
-        feel = Path.Combine(radice, "stubs", "feel")
+    Protected Overrides Sub Prepara()
         Using wav As New BinaryWriter(File.Create(Path.Combine(feel, "media", "long.wav")))
             wav.Write("RIFF".ToCharArray()) : wav.Write(36 + LUNGO) : wav.Write("WAVEfmt ".ToCharArray())
             wav.Write(16) : wav.Write(CShort(1)) : wav.Write(CShort(2)) : wav.Write(44100) : wav.Write(176400) : wav.Write(CShort(4)) : wav.Write(CShort(16))
@@ -33,7 +28,10 @@ Public Class SoundTests
         aperto = False
         Dim lettore As New Thread(AddressOf Leggi) With {.IsBackground = True}
         lettore.Start()
-        finestra = OpenMain(feel)
+    End Sub
+
+    <SetUp>
+    Public Sub Apri()
         finestra.TabControl1.SelectedTab = finestra.TabPage4
         Pump()
     End Sub
@@ -53,10 +51,8 @@ Public Class SoundTests
 
     <TearDown>
     Public Sub Chiudi()
-        Discard(finestra)
         ' A reader still waiting for a player is let go by opening the FIFO from this side.
         If Not aperto Then File.Open(cattura, FileMode.Open, FileAccess.Write, FileShare.ReadWrite).Dispose()
-        RemoveStubs(radice)
     End Sub
 
     <Test>
