@@ -94,9 +94,8 @@ Public Class main
             salva.ShowDialog(Me)
             If salva.returnsave Then
                 If feel_tool.feel_level_saverequest Then cmdSave_Click(cmdSave, EventArgs.Empty)
-                Dim emulatore As ucEmulator = feel_tool.platform_selected.Controls(0)
-                If feel_tool.platform_level_saverequest Then emulatore.salva_platform()
-                If feel_tool.emu_level_saverequest Then emulatore.salva_sistema()
+                If feel_tool.platform_level_saverequest Then CType(feel_tool.platform_selected.Controls(0), ucEmulator).salva_platform()
+                If feel_tool.emu_level_saverequest Then CType(feel_tool.platform_selected.Controls(0), ucEmulator).salva_sistema()
             End If
         End If
     End Sub

@@ -60,7 +60,11 @@ Public Class ucEmulator
         salva_sistema()
     End Sub
 
+    ''' <summary>
+    ''' Writes the selected system's INI; with no system selected there is nothing to write.
+    ''' </summary>
     Public Sub salva_sistema()
+        If lstSystem.SelectedItem Is Nothing Then Exit Sub
         File.WriteAllText(file_sistema(lstSystem.SelectedItem), txtINI.Text)
         cmdSaveEmulator.Enabled = False
         feel_tool.emu_level_saverequest = False
