@@ -35,10 +35,10 @@ Public Class main
         For Each cartella As DirectoryInfo In New DirectoryInfo(feel_tool.feel_base_path & "\layouts\").GetDirectories()
             imp_current_layout.Items.Add(cartella.Name)
         Next
-        Dim liste() As ComboBox = {imp_sound_fx_list, imp_sound_fx_menu, imp_sound_fx_confirm, imp_sound_fx_cancel, imp_music_path}
-        For Each lista As ComboBox In liste
+        Dim media As FileInfo() = New DirectoryInfo(feel_tool.feel_base_path & "\media\").GetFiles()
+        For Each lista As ComboBox In {imp_sound_fx_list, imp_sound_fx_menu, imp_sound_fx_confirm, imp_sound_fx_cancel, imp_music_path}
             lista.Items.Clear()
-            For Each file As FileInfo In New DirectoryInfo(feel_tool.feel_base_path & "\media\").GetFiles()
+            For Each file As FileInfo In media
                 lista.Items.Add(file.Name)
             Next
         Next

@@ -22,16 +22,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        'Esegue l'override della proprietà CurrentUICulture del thread corrente per tutte le ricerche di risorse.
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set
-                resourceCulture = value
-            End Set
-        End Property
-
         Friend ReadOnly Property _025_64() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("_025_64", resourceCulture), System.Drawing.Bitmap)
