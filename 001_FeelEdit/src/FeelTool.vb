@@ -28,8 +28,8 @@ Public Class FeelTool
 
                 Dim posizione_precedente As Integer = posizione_leggiriga
                 riga = leggi_riga(txtINI)
-                ' leggi_riga leaves the cursor unchanged at the end of the text, so an unchanged
-                ' cursor means the last line was read.
+                ' leggi_riga leaves the cursor unchanged at the end of the text and moves it past the
+                ' end after a last line without CRLF, so either means the last line was read.
                 If (posizione_leggiriga = posizione_precedente OrElse posizione_leggiriga > txtINI.Text.Length) AndAlso chiave_riga(riga) <> chiave Then
                     Throw New KeyNotFoundException(chiave)
                 End If
@@ -56,7 +56,8 @@ Public Class FeelTool
                     cambia = chiave & Space(40 - chiave.Length) & valore
                 End If
 
-                ' The cursor sits past the line's CRLF, so the line starts at cursor - 2 - length.
+                ' The cursor sits past the line's CRLF (two past a last line without one), so the
+                ' line starts at cursor - 2 - length.
                 ' For "ab" followed by CRLF at the start of the text, 4 - 2 - 2 = 0.
                 txtINI.Text = txtINI.Text.Remove(posizione_leggiriga - 2 - riga.Length, riga.Length)
 
@@ -123,7 +124,8 @@ Public Class FeelTool
     Private posizione_leggiriga As Integer
 
     ''' <summary>
-    ''' Reads from the cursor up to the next CR and moves the cursor past the assumed CRLF.
+    ''' Reads from the cursor up to the next CR and moves the cursor past the assumed CRLF, also
+    ''' after a last line without one. At the end of the text the cursor stays unchanged.
     ''' </summary>
     Private Function leggi_riga(ByVal txtINI As TextBox, Optional ByVal nuovalettura As Boolean = False) As String
 
@@ -149,7 +151,7 @@ Public Class FeelTool
         End While
 
 
-        If txtINI.Text.Length <> posizione_leggiriga + i Then
+        If txtINI.Text.Length <> posizione_leggiriga Then
             posizione_leggiriga += i + 2
         End If
 

@@ -21,6 +21,12 @@ Public Class FeelToolTests
     End Sub
 
     <Test>
+    Public Sub RewritesALastLineWithoutCrLf()
+        Assert.That(Cambia("test_mode 0" & vbCrLf & "use_joypad 1", "use_joypad", "0"),
+                    [Is].EqualTo("test_mode 0" & vbCrLf & IniLine("use_joypad", "0")))
+    End Sub
+
+    <Test>
     Public Sub AppendsAMissingKey()
         Assert.That(Cambia("layout_test_mode 1", "test_mode", "0"),
                     [Is].EqualTo("layout_test_mode 1" & vbCrLf & IniLine("test_mode", "0") & vbCrLf))
