@@ -32,7 +32,7 @@ Public Class ucLayoutItem
                 Case [_tipo].romcount
                     item_testo_evidenziato.Visible = False
                     item_fondo.Text = "Rom Count 100/100"
-                Case [_tipo].cabinet
+                Case [_tipo].marquee, [_tipo].cabinet
                     item_testo_evidenziato.Visible = False
                     item_fondo.Text = ""
             End Select

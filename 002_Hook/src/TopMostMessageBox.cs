@@ -66,12 +66,19 @@ namespace Hook
             // Hooked after Show, so keys pressed before this line are not seen.
             topmostForm.KeyPress += new KeyPressEventHandler(topmostForm_KeyPress);
 
-            // Pumps messages by hand instead of ShowDialog; the loop ends only after a '1' or '2'
-            // key press, so the caller blocks until then.
-            while (result == DialogResult.None)
+            // Pumps messages by hand instead of ShowDialog; the loop ends after a '1' or '2' key
+            // press, or when the prompt is closed, alone or with its owner, which disposes it or
+            // lets it go.
+            while (result == DialogResult.None && !topmostForm.IsDisposed && topmostForm.Owner == form)
 
             {
                 Application.DoEvents();
+            }
+
+            // A prompt closed with no answer answers Cancel, as a closed dialog does.
+            if (result == DialogResult.None)
+            {
+                result = DialogResult.Cancel;
             }
 
             topmostForm.Close();

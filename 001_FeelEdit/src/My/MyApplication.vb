@@ -6,17 +6,23 @@ Partial Class MyApplication
         AddHandler AppDomain.CurrentDomain.AssemblyResolve, New ResolveEventHandler(AddressOf CurrentDomain_AssemblyResolve)
     End Sub
 
+    Private zip As Reflection.Assembly
+
     ''' <summary>
     ''' incorpora la dll Ionic.Zip.dll ed la carica
     ''' </summary>
     Private Function CurrentDomain_AssemblyResolve(ByVal sender As Object, ByVal e As System.ResolveEventArgs) As System.Reflection.Assembly
-        ' Every failed assembly resolution is answered with the embedded Ionic.Zip, whatever
-        ' e.Name asks for.
-        Dim ios As IO.Stream = _
-            Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream("FeelEdit.Ionic.Zip.dll")
-        Dim buffer(ios.Length) As Byte
-        ios.Read(buffer, 0, CInt(ios.Length))
-        Return Reflection.Assembly.Load(buffer)
+        ' The embedded Ionic.Zip is loaded once, and returned only when e.Name asks for it.
+        If zip Is Nothing Then
+            Using ios As IO.Stream = _
+                Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream("FeelEdit.Ionic.Zip.dll")
+                Dim buffer(ios.Length) As Byte
+                ios.Read(buffer, 0, CInt(ios.Length))
+                zip = Reflection.Assembly.Load(buffer)
+            End Using
+        End If
+        If New Reflection.AssemblyName(e.Name).Name = zip.GetName().Name Then Return zip
+        Return Nothing
     End Function
 
 
