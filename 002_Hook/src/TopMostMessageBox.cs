@@ -67,8 +67,8 @@ namespace Hook
             topmostForm.KeyPress += new KeyPressEventHandler(topmostForm_KeyPress);
 
             // Pumps messages by hand instead of ShowDialog; the loop ends after a '1' or '2' key
-            // press, or when the prompt is closed, alone or with its owner, which disposes it or
-            // lets it go.
+            // press, or when the prompt is closed, alone or with its owner (which disposes it, or
+            // under Mono only clears its Owner).
             while (result == DialogResult.None && !topmostForm.IsDisposed && topmostForm.Owner == form)
 
             {
