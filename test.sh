@@ -6,7 +6,7 @@ cd "$(dirname "$0")"
 ./build.sh
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 run=(mono "$packages/nunit.consolerunner/3.22.0/tools/nunit3-console.exe" --inprocess --noresult
-     001_FeelEdit/tests/bin/Release/net48/FeelEdit.Tests.dll 002_Hook/tests/bin/Release/net48/Hook.Tests.dll)
+     FeelEdit/tests/bin/Release/net48/FeelEdit.Tests.dll Hook/tests/bin/Release/net48/Hook.Tests.dll)
 [ -n "$DISPLAY" ] || run=(xvfb-run -a -s "-screen 0 1280x1024x24" "${run[@]}")
 log=$(mktemp)
 set +e
