@@ -34,7 +34,7 @@ Public Class frmKeyPress
         Me.Close()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
+    Private Sub Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
         Dim js As SharpDX.DirectInput.JoystickState
         Dim kb As SharpDX.DirectInput.KeyboardState
         Dim tasto As String = ""

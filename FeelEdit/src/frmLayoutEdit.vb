@@ -38,11 +38,11 @@ Public Class frmLayoutEdit
         End Set
     End Property
 
-    Private Sub frmLayouEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmLayoutEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         preview.Close()
     End Sub
 
-    Private Sub frmLayouEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLayoutEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         preview = New frmLayoutPreview(Me)
         ' Width of both windows plus a 10 px gap, used to center the pair. With a 1920 px work
         ' area and 900 px in total, the editor's Left is 510.
@@ -79,7 +79,7 @@ Public Class frmLayoutEdit
     ''' selecteditem, and do nothing while no item is selected; setting selecteditem again shows
     ''' its new bounds.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_size_up_plus.Click
+    Private Sub btn_size_up_plus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_size_up_plus.Click
         If selecteditem Is Nothing Then Exit Sub
         selecteditem.Top -= 1
         selecteditem.Height += 1
@@ -89,7 +89,7 @@ Public Class frmLayoutEdit
     ''' <summary>
     ''' Shrinks from the top edge and keeps the bottom edge fixed, the reverse of the step above.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_size_up_minus.Click
+    Private Sub btn_size_up_minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_size_up_minus.Click
         If selecteditem Is Nothing Then Exit Sub
         selecteditem.Top += 1
         selecteditem.Height -= 1

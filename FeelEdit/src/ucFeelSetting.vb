@@ -280,7 +280,7 @@ Public Class ucFeelSetting
 
     End Sub
 
-    Private Sub imp_emulator_title_TextChanged(sender As System.Object, e As System.EventArgs) Handles imp_music_volume.TextChanged, imp_sound_fx_volume.TextChanged, imp_music_path.TextChanged
+    Private Sub imp_music_volume_TextChanged(sender As System.Object, e As System.EventArgs) Handles imp_music_volume.TextChanged, imp_sound_fx_volume.TextChanged, imp_music_path.TextChanged
 
         Select Case levelsetting
             Case LevelSettingType.Platform
