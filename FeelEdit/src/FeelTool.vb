@@ -1,6 +1,3 @@
-Imports System.Windows.Forms.TreeView
-Imports FeelEdit.list
-Imports FeelEdit.record
 Public Class FeelTool
 
     Public feel_base_path As String

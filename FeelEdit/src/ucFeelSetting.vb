@@ -13,10 +13,7 @@ Public Class ucFeelSetting
             _levelsetting = value
         End Set
     End Property
-    ''' <summary>
-    ''' The level is stored as an Integer and converted back to LevelSettingType on read.
-    ''' </summary>
-    Private _levelsetting As Integer
+    Private _levelsetting As LevelSettingType
 
     Public Property warning_visible As Boolean
         Get
