@@ -2,7 +2,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Shared steps of the tests: a fresh copy of the stand-in Feel folder, a main window that has
-''' opened it, the message pump, and answers to the modal windows that the jobs open.
+''' opened it, the message pump, and answers to the modal windows that the program opens.
 ''' </summary>
 Module Helpers
 
