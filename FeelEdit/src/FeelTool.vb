@@ -138,7 +138,7 @@ Public Class FeelTool
 
         While txtINI.Text.Length() > posizione_leggiriga + i
 
-            If Asc(txtINI.Text(posizione_leggiriga + i)) = 13 Then
+            If txtINI.Text(posizione_leggiriga + i) = vbCr Then
                 Exit While
             Else
                 leggi_riga += txtINI.Text(posizione_leggiriga + i)
